@@ -33,8 +33,8 @@ Public Class Form1
         Dim numParagraphs As Integer = TrackBarParagraphs.Value
         Dim numWordsPerParagraph As Integer = TrackBarWords.Value
         Dim selectedTag As String = ComboBoxTags.SelectedItem?.ToString()
-        ' With no item chosen, SelectedItem is Nothing, which never equals "Yes", so the output
-        ' stays unwrapped.
+        ' With no item chosen, SelectedItem is Nothing, which never equals "Yes", and with no tag
+        ' chosen there is nothing to wrap in, so either way the output stays unwrapped.
         Dim includeHtml As String = ComboBoxInclude.SelectedItem?.ToString()
 
         ' Generate the Lorem Ipsum text
@@ -55,7 +55,7 @@ Public Class Form1
             Dim paragraph As String = GenerateWords(wordsPerParagraph, loremText)
 
             ' Include HTML tags if selected
-            If includeHtml = "Yes" Then
+            If includeHtml = "Yes" AndAlso tag IsNot Nothing Then
                 generatedText.Add($"<{tag}>{paragraph}</{tag}>")
             Else
                 generatedText.Add(paragraph)
